@@ -1,0 +1,93 @@
+Public Class FormTests
+    <Fact>
+    Sub StartShowsStageOneSpotsWithTheirLevels()
+        Using f = Shown()
+            Assert.Equal("1st Stage", f.LblMessege.Text)
+            For row = 1 To 12
+                Dim level = f.myGame.Getit(row, 2)
+                If row > 6 Then Assert.Equal(0.0, level)
+                Assert.Equal(level > 0, Spot(f, row).Visible)
+                Assert.Equal(CStr(level), Spot(f, row).Text)
+                Assert.Equal(New Point(f.myGame.Getit(row, 0), f.myGame.Getit(row, 1)), Spot(f, row).Location)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Sub HelpersClearOrLowerTheSpotAndHideAnIcon()
+        Using f = Shown()
+            PutSpot(f, 1, 200)
+            f.CleanSaru()
+            Assert.Equal(198.0, f.myGame.Getit(1, 2))
+            Assert.True(f.BtnChemiB.Visible)
+            f.BtnChemiB.PerformClick()
+            Assert.False(f.LblChem1B.Visible)
+            Assert.True(f.LblChem2B.Visible)
+            f.CleanSaru()
+            Assert.Equal(73.0, f.myGame.Getit(1, 2))
+            f.CleanSaru()
+            Assert.Equal(71.0, f.myGame.Getit(1, 2))
+            Assert.True(f.BtnChemi.Visible)
+            f.BtnChemi.PerformClick()
+            Assert.False(f.LblChem1.Visible)
+            Assert.True(f.LblChem2.Visible)
+            f.CleanSaru()
+            Assert.Equal(0.0, f.myGame.Getit(1, 2))
+            Assert.Equal(1D, f.NumChemCounter.Value)
+            Assert.Equal(1D, f.NumChemCounterB.Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub CarAndWalkSwitchTheImages()
+        Using f = Shown()
+            f.BtnCar.PerformClick()
+            f.GeoSaru()
+            Assert.Equal(1D, f.NumCarSw.Value)
+            Assert.Equal({1, 0, 2}, {f.LblOsaru.ImageIndex, f.BtnCar.ImageIndex, f.BtnWalk.ImageIndex})
+            f.BtnWalk.PerformClick()
+            f.GeoSaru()
+            Assert.Equal(0D, f.NumCarSw.Value)
+            Assert.Equal({0, 1, 0}, {f.LblOsaru.ImageIndex, f.BtnCar.ImageIndex, f.BtnWalk.ImageIndex})
+        End Using
+    End Sub
+
+    <Fact>
+    Sub SpeedBoxSetsTheClockInterval()
+        Using f = Shown()
+            For Each pair In {({2, 50}), ({0, 150}), ({1, 100})}
+                f.CbxSpeed.SelectedIndex = pair(0)
+                Assert.Equal(pair(1), f.GameClock.Interval)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Sub MonkeyTurnsOnlyOnGridLines()
+        Using f = Shown()
+            f.BtnDwn.PerformClick()
+            f.BtnRgt.PerformClick()
+            PutSaru(f, 32, 40)
+            f.MoveSaru()
+            Assert.Equal({32.0, 41.0}, {f.myGame.Getit(0, 0), f.myGame.Getit(0, 1)})
+            PutSaru(f, 32, 64)
+            f.MoveSaru()
+            Assert.Equal({33.0, 64.0}, {f.myGame.Getit(0, 0), f.myGame.Getit(0, 1)})
+            f.BtnCar.PerformClick()
+            f.MoveSaru()
+            Assert.Equal({34.0, 64.0}, {f.myGame.Getit(0, 0), f.myGame.Getit(0, 1)})
+        End Using
+    End Sub
+
+    <Fact>
+    Sub CleaningTakesTwoAndStopsTheMonkey()
+        Using f = Shown()
+            f.BtnUp.PerformClick()
+            PutSpot(f, 2, 100)
+            PutSpot(f, 3, 1)
+            f.CleanSaru()
+            Assert.Equal({98.0, 0.0}, {f.myGame.Getit(2, 2), f.myGame.Getit(3, 2)})
+            Assert.Equal(0D, f.NumDirNow.Value)
+        End Using
+    End Sub
+End Class
