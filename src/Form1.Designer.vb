@@ -122,11 +122,11 @@ Partial Class Form1
         '
         Me.PnlControl.BackColor = System.Drawing.Color.Black
         Me.PnlControl.Controls.Add(Me.LblMessege)
+        Me.PnlControl.Controls.Add(Me.BtnDwn)
         Me.PnlControl.Controls.Add(Me.BtnLft)
         Me.PnlControl.Controls.Add(Me.PnlMap)
         Me.PnlControl.Controls.Add(Me.BtnRgt)
         Me.PnlControl.Controls.Add(Me.BtnUp)
-        Me.PnlControl.Controls.Add(Me.BtnDwn)
         Me.PnlControl.Controls.Add(Me.PnlPhone)
         Me.PnlControl.Location = New System.Drawing.Point(0, 0)
         Me.PnlControl.Name = "PnlControl"
@@ -729,7 +729,7 @@ Partial Class Form1
         Me.NumClockSW.DecimalPlaces = 1
         Me.NumClockSW.ForeColor = System.Drawing.Color.Black
         Me.NumClockSW.Location = New System.Drawing.Point(264, 576)
-        Me.NumClockSW.Maximum = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumClockSW.Maximum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumClockSW.Name = "NumClockSW"
         Me.NumClockSW.Size = New System.Drawing.Size(48, 23)
         Me.NumClockSW.TabIndex = 148
@@ -846,7 +846,6 @@ Partial Class Form1
         '
         'LblChemiDama
         '
-        Me.LblChemiDama.AutoSize = True
         Me.LblChemiDama.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.LblChemiDama.Location = New System.Drawing.Point(0, 0)
         Me.LblChemiDama.Name = "LblChemiDama"

@@ -42,6 +42,9 @@ Public Class Form1
         GeoSaru()
         GeoDsts()
         ShowDsts()
+        ' The clock runs while the form is open. NumClockSW pauses the game and NumGameFin
+        ' drives the end-of-game animation.
+        Me.GameClock.Enabled = True
     End Sub
 
     ''' <summary>
@@ -167,6 +170,7 @@ Public Class Form1
         'myGeo is used for the Display Direction of the monster. -End
 
         'Saru and Dst Label are Enable.
+        Me.LblOsaru.Visible = True
         Me.LblDst1.Visible = True
         Me.LblDst2.Visible = True
         Me.LblDst3.Visible = True
