@@ -17,6 +17,12 @@ Friend Module Game
         Next
     End Sub
 
+    ''' <summary>The control that a click on the middle of the given one reaches.</summary>
+    Function OnTop(ByVal c As Control) As Control
+        Dim middle = c.Parent.PointToClient(c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2)))
+        Return c.Parent.GetChildAtPoint(middle, GetChildAtPointSkip.Invisible)
+    End Function
+
     Function Spot(ByVal f As Form1, ByVal row As Integer) As Label
         Return f.PnlMap.Controls("LblDst" & row)
     End Function
@@ -31,5 +37,26 @@ Friend Module Game
         f.myGame.Setit(f.myGame.Getit(0, 0), row, 0)
         f.myGame.Setit(f.myGame.Getit(0, 1), row, 1)
         f.myGame.Setit(level, row, 2)
+    End Sub
+End Module
+
+Friend Module Stage
+    ''' <summary>Begins a stage on a shown form, with every spot parked on the far corner at level 100.</summary>
+    Function Begun() As Form1
+        Dim f = Shown()
+        f.BtnBegin.PerformClick()
+        For row = 1 To 12
+            For col = 0 To 4
+                f.myGame.Setit(If(col = 2, 100, 256), row, col)
+            Next
+        Next
+        PutSaru(f, 64, 64)
+        Return f
+    End Function
+
+    Sub Levels(ByVal f As Form1, ByVal level As Integer)
+        For row = 1 To 12
+            f.myGame.Setit(level, row, 2)
+        Next
     End Sub
 End Module
