@@ -262,6 +262,9 @@ Public Class Form1
         Me.BtnPause.Visible = True
         Me.BtnPlay.Visible = True
         Me.BtnRetrie.Visible = True
+        Me.BtnPause.Enabled = True
+        Me.BtnPlay.Enabled = True
+        Me.BtnRetrie.Enabled = True
         'Game Begin Now!
         InitializeData()
         ' This comes after InitializeData so that the stage setup above could still read last
