@@ -247,7 +247,7 @@ Partial Class Form1
         '
         Me.NumInterval.Enabled = False
         Me.NumInterval.Location = New System.Drawing.Point(8, 48)
-        Me.NumInterval.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumInterval.Maximum = New Decimal(New Integer() {-1, -1, -1, 0})
         Me.NumInterval.Name = "NumInterval"
         Me.NumInterval.Size = New System.Drawing.Size(120, 20)
         Me.NumInterval.TabIndex = 13
@@ -433,7 +433,7 @@ Partial Class Form1
         '
         Me.NumChemCounterB.Enabled = False
         Me.NumChemCounterB.Location = New System.Drawing.Point(0, 40)
-        Me.NumChemCounterB.Maximum = New Decimal(New Integer() {5, 0, 0, 0})
+        Me.NumChemCounterB.Maximum = New Decimal(New Integer() {-1, -1, -1, 0})
         Me.NumChemCounterB.Name = "NumChemCounterB"
         Me.NumChemCounterB.Size = New System.Drawing.Size(48, 20)
         Me.NumChemCounterB.TabIndex = 120
@@ -534,7 +534,7 @@ Partial Class Form1
         'NumCarCounter
         '
         Me.NumCarCounter.Enabled = False
-        Me.NumCarCounter.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NumCarCounter.Maximum = New Decimal(New Integer() {-1, -1, -1, 0})
         Me.NumCarCounter.Name = "NumCarCounter"
         Me.NumCarCounter.Size = New System.Drawing.Size(48, 20)
         Me.NumCarCounter.TabIndex = 119
