@@ -242,13 +242,15 @@ Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Clears the helper and car use counts and repaints the car button at full brightness.
+    ''' Clears the helper and car use counts, repaints the car button at full brightness and shows
+    ''' every C and M icon again.
     ''' </summary>
     Public Sub RstCounter()
         Me.NumChemCounter.Value = 0
         Me.NumChemCounterB.Value = 0
         Me.NumCarCounter.Value = 0
         DrawCar()
+        DrawChemi()
 
     End Sub
 
