@@ -80,6 +80,27 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Sub MonstersTurnOnlyOnGridLinesAndCarSpotMonstersMoveTwo()
+        Using f = Shown()
+            For Each row In {1, 10}
+                f.myGame.Setit(2, row, 5)
+                f.myGame.Setit(3, row, 6)
+            Next
+            f.myGame.Setit(32, 1, 3)
+            f.myGame.Setit(40, 1, 4)
+            f.MoveMon(1)
+            Assert.Equal({32.0, 41.0}, {f.myGame.Getit(1, 3), f.myGame.Getit(1, 4)})
+            f.myGame.Setit(64, 1, 4)
+            f.MoveMon(1)
+            Assert.Equal({33.0, 64.0, 2.0}, {f.myGame.Getit(1, 3), f.myGame.Getit(1, 4), f.myGame.Getit(1, 6)})
+            f.myGame.Setit(32, 10, 3)
+            f.myGame.Setit(64, 10, 4)
+            f.MoveMon(10)
+            Assert.Equal({34.0, 64.0}, {f.myGame.Getit(10, 3), f.myGame.Getit(10, 4)})
+        End Using
+    End Sub
+
+    <Fact>
     Sub CleaningTakesTwoAndStopsTheMonkey()
         Using f = Shown()
             f.BtnUp.PerformClick()
