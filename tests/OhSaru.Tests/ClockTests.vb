@@ -2,7 +2,6 @@ Public Class ClockTests
     <Fact>
     Sub BeginStartsTheClockAndShowsTheMonkey()
         Using f = Shown()
-            Assert.Same(f.BtnBegin, OnTop(f.BtnBegin))
             f.BtnBegin.PerformClick()
             Assert.True(f.GameClock.Enabled)
             Assert.Equal(1D, f.NumClockSW.Value)

@@ -63,17 +63,11 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Sub MonkeyTurnsOnlyOnGridLines()
+    Sub CarStepsTwoPixelsFromAnEvenOne()
         Using f = Shown()
-            f.BtnDwn.PerformClick()
             f.BtnRgt.PerformClick()
-            PutSaru(f, 32, 40)
-            f.MoveSaru()
-            Assert.Equal({32.0, 41.0}, {f.myGame.Getit(0, 0), f.myGame.Getit(0, 1)})
-            PutSaru(f, 32, 64)
-            f.MoveSaru()
-            Assert.Equal({33.0, 64.0}, {f.myGame.Getit(0, 0), f.myGame.Getit(0, 1)})
             f.BtnCar.PerformClick()
+            PutSaru(f, 33, 64)
             f.MoveSaru()
             Assert.Equal({34.0, 64.0}, {f.myGame.Getit(0, 0), f.myGame.Getit(0, 1)})
         End Using

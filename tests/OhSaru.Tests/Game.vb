@@ -19,7 +19,7 @@ Friend Module Game
 
     ''' <summary>The control that a click on the middle of the given one reaches.</summary>
     Function OnTop(ByVal c As Control) As Control
-        Dim middle = c.Parent.PointToClient(c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2)))
+        Dim middle = New Point(c.Left + c.Width \ 2, c.Top + c.Height \ 2)
         Return c.Parent.GetChildAtPoint(middle, GetChildAtPointSkip.Invisible)
     End Function
 
