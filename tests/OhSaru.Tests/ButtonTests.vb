@@ -19,16 +19,12 @@ Public Class ButtonTests
     Sub RetryAfterGameOverBringsBackStageOne()
         Using f = Begun()
             f.NumStage.Value = 2
-            PutSpot(f, 1, 200)
-            f.CleanSaru()
-            f.BtnChemiB.PerformClick()
             f.GameOver()
             f.BtnRetrie.PerformClick()
             Assert.True(f.BtnBegin.Visible)
             Assert.Equal("やってみる", f.BtnBegin.Text)
             f.BtnBegin.PerformClick()
             Assert.Equal("1st Stage", f.LblMessege.Text)
-            Assert.True(f.LblChem1B.Visible)
         End Using
     End Sub
 End Class

@@ -78,11 +78,15 @@ Public Class ClockTests
             f.NumChemCounter.Value = 4
             f.NumCarCounter.Value = 1000
             f.NumInterval.Value = 600
+            PutSpot(f, 1, 200)
+            f.CleanSaru()
+            f.BtnChemiB.PerformClick()
             Levels(f, 0)
             Tick(f)
             Assert.Equal({"200", "たいへん だったね…。", "2nd Stage"}, {f.LblYourScore.Text, f.LblMessege.Text, f.BtnBegin.Text})
             f.BtnBegin.PerformClick()
             Assert.Equal("2nd Stage", f.LblMessege.Text)
+            Assert.True(f.LblChem1B.Visible)
             Assert.True(f.myGame.Getit(7, 2) + f.myGame.Getit(8, 2) + f.myGame.Getit(9, 2) > 0)
             Assert.True(f.myGame.Getit(10, 2) + f.myGame.Getit(11, 2) + f.myGame.Getit(12, 2) > 0)
             f.NumInterval.Value = 960
