@@ -813,7 +813,7 @@ Partial Class Form1
         '
         Me.NumChemCounter.Enabled = False
         Me.NumChemCounter.Location = New System.Drawing.Point(0, 0)
-        Me.NumChemCounter.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.NumChemCounter.Maximum = New Decimal(New Integer() {-1, -1, -1, 0})
         Me.NumChemCounter.Name = "NumChemCounter"
         Me.NumChemCounter.Size = New System.Drawing.Size(48, 20)
         Me.NumChemCounter.TabIndex = 118

@@ -35,6 +35,10 @@ Public Class FormTests
             Assert.Equal(0.0, f.myGame.Getit(1, 2))
             Assert.Equal(1D, f.NumChemCounter.Value)
             Assert.Equal(1D, f.NumChemCounterB.Value)
+            Assert.True(f.BtnChemi.Visible)
+            f.NumChemCounter.Value = 20
+            f.BtnChemi.PerformClick()
+            Assert.Equal(21D, f.NumChemCounter.Value)
         End Using
     End Sub
 
