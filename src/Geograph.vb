@@ -8,10 +8,9 @@ Public Class Geograph
         Board.SetValue(value, index1, index2)
     End Sub
 
-    Public Function Getit(ByVal index3 As Integer, ByVal index4 As Integer)
+    Public Function Getit(ByVal index1 As Integer, ByVal index2 As Integer)
         ' Indices outside Board's bounds throw.
-        Dim Earth As Double = CDbl(Board.GetValue(index3, index4))
-        Return Earth
+        Return CDbl(Board.GetValue(index1, index2))
     End Function
 
 End Class
