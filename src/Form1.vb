@@ -90,20 +90,17 @@ Public Class Form1
         For myAlfa = 0 To 12
             'Dst's X and Y
             For myGeo = 0 To 1
-                Dim myTy As Integer
-                myTy = Geo()
-                Me.myGame.Setit(myTy, myAlfa, myGeo)
+                Me.myGame.Setit(Geo(), myAlfa, myGeo)
                 ' Each monster starts on top of its own spot.
                 Me.myGame.Setit(Me.myGame.Getit(myAlfa, myGeo), myAlfa, myGeo + 3)
             Next myGeo
         Next myAlfa
 
         'Color Set New Stage (Start)
-        Dim myIndexStage As Decimal = Int(Me.NumStage.Value)
         ' Rows 1 to 6 always get a level. Rows that are skipped keep the level left by the last
         ' stage, and that level is 0, since a stage only advances after CheckFinish sees every
         ' level at 0.
-        Select Case myIndexStage
+        Select Case Me.NumStage.Value
             Case 1          '-----------------------------
                 ' A level of 0 here means the spot starts clean and hidden, and it never grows.
                 For myAlfa = 1 To 6
@@ -763,14 +760,12 @@ JoinOne:
     ''' </summary>
     Public Sub DirMon()
         Dim myAlfa As Integer
-        Dim myTemb As Integer
         Dim myGeo As Integer
         For myAlfa = 1 To 12
             Randomize()
             ' Int(Rnd() * 1.02) is 1 only when Rnd is at least 1/1.02, so each monster has about a
             ' 2% chance per tick to pick a new direction.
             If Int(Rnd() * 1.02) = 0 Then GoTo JoinOne
-            myTemb = myGame.Getit(myAlfa, 5)
             Randomize()
             myGeo = Int(Rnd() * 4) + 1
             If Me.myGame.Getit(myAlfa, 5) = myGeo Then GoTo JoinOne
@@ -783,8 +778,7 @@ JoinOne:
     ''' Records the direction just taken, so that MoveMon0 keeps to it between grid lines.
     ''' </summary>
     Public Sub UpDateMonDir(ByVal Mu As Integer)
-        Dim myTemb As Integer = Me.myGame.Getit(Mu, 5)
-        Me.myGame.Setit(myTemb, Mu, 6)
+        Me.myGame.Setit(Me.myGame.Getit(Mu, 5), Mu, 6)
     End Sub
 
     ''' <summary>
@@ -1057,8 +1051,7 @@ JoinOne:
     ''' Levels are never negative, so a total of 0 means every spot is clean.
     ''' </summary>
     Public Sub CheckFinish()
-        Dim myAli As Integer = 0
-        myAli = 1
+        Dim myAli As Integer
         Dim myTotal As Integer
         For myAli = 1 To 12
             myTotal += Me.myGame.Getit(myAli, 2)
