@@ -341,7 +341,7 @@ JoinOne:
                 If CBool(Me.myGame.Getit(myGeo, 7)) Then MoveMon(myGeo)
             Next myGeo
             '-----------CarConsideration
-            If CBool(Int(Me.NumCarSw.Value)) Then Me.NumCarCounter.Value = Me.NumCarCounter.Value + 1
+            If CBool(Me.NumCarSw.Value) Then Me.NumCarCounter.Value = Me.NumCarCounter.Value + 1
             '------------Mon gets Position.
             MonGeo()
             ' The move comes first, then the label, then the cleaning, so a spot is cleaned on the
@@ -1065,7 +1065,7 @@ JoinOne:
         Dim myScore As Double
         ' The score is 120000 / ticks. For example, 1500 ticks give Int(100 / 1.25) = 80, and 1200
         ' ticks (one shown minute) give 100.
-        myScore = CDbl(Int(1 / (Me.NumInterval.Value / 1200) * 100))
+        myScore = Int(1 / (Me.NumInterval.Value / 1200) * 100)
         Me.LblYourScore.Text = CStr(myScore)
 
         Me.LblCongratulations.Text = "Congratulations!"
@@ -1125,7 +1125,7 @@ JoinOne:
     ''' </summary>
     Public Sub ClockRun()
         Dim myTime As Double
-        myTime = CDbl(Me.NumInterval.Value / 2 * 1)
+        myTime = Me.NumInterval.Value / 2
         Dim myFun As Double = myTime / 6000
         Dim myMin As Double = (myFun - Int(myFun)) * 10
         Dim mySec As Double = (myMin - Int(myMin)) * 6
@@ -1142,7 +1142,7 @@ JoinOne:
             Dim myAl As Double
             ' This is the logistic map with r = 3.8. It keeps a value in (0, 1) inside (0, 0.95],
             ' so the alpha below stays at or under 242.
-            myAl = CDbl(3.8 * Me.NumClockAlfa.Value * (1 - Me.NumClockAlfa.Value))
+            myAl = 3.8 * Me.NumClockAlfa.Value * (1 - Me.NumClockAlfa.Value)
             Me.NumClockAlfa.Value = myAl
             Me.LblClock.BackColor = System.Drawing.Color.FromArgb(Int(myAl * 255), 255, 221, 0)
         End If
@@ -1301,7 +1301,7 @@ JoinOne:
     ''' The button darkens by 1 for every 8 car ticks. For example, 400 ticks give a grey of 205.
     ''' </summary>
     Public Sub DrawCar()
-        Dim myIzm As Integer = CInt(255 - Int(Me.NumCarCounter.Value / 8))
+        Dim myIzm As Integer = 255 - Int(Me.NumCarCounter.Value / 8)
         If myIzm < 0 Then
             Me.BtnCar.BackColor = System.Drawing.Color.FromArgb(255, 0, 0, 0)
         Else
