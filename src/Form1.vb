@@ -84,17 +84,17 @@ Public Class Form1
         ' clock returns to opaque white until the next game ends.
         Me.LblClock.BackColor = System.Drawing.Color.FromArgb(255, 255, 255, 255)
 
-        Dim myAlfa As Integer
+        Dim myRow As Integer
         Dim myGeo As Integer
         ' Row 0 also gets a random grid cell, so the monkey starts somewhere new each stage.
-        For myAlfa = 0 To 12
+        For myRow = 0 To 12
             'Dst's X and Y
             For myGeo = 0 To 1
-                Me.myGame.Setit(Geo(), myAlfa, myGeo)
+                Me.myGame.Setit(Geo(), myRow, myGeo)
                 ' Each monster starts on top of its own spot.
-                Me.myGame.Setit(Me.myGame.Getit(myAlfa, myGeo), myAlfa, myGeo + 3)
+                Me.myGame.Setit(Me.myGame.Getit(myRow, myGeo), myRow, myGeo + 3)
             Next myGeo
-        Next myAlfa
+        Next myRow
 
         'Color Set New Stage (Start)
         ' Rows 1 to 6 always get a level. Rows that are skipped keep the level left by the last
@@ -103,67 +103,67 @@ Public Class Form1
         Select Case Me.NumStage.Value
             Case 1          '-----------------------------
                 ' A level of 0 here means the spot starts clean and hidden, and it never grows.
-                For myAlfa = 1 To 6
-                    Me.myGame.Setit(Alfa(), myAlfa, 2)
-                Next myAlfa
-                For myAlfa = 7 To 9
-                    Me.myGame.Setit(0, myAlfa, 2)
-                Next myAlfa
-                For myAlfa = 10 To 12
-                    Me.myGame.Setit(0, myAlfa, 2)
-                Next myAlfa
+                For myRow = 1 To 6
+                    Me.myGame.Setit(Alfa(), myRow, 2)
+                Next myRow
+                For myRow = 7 To 9
+                    Me.myGame.Setit(0, myRow, 2)
+                Next myRow
+                For myRow = 10 To 12
+                    Me.myGame.Setit(0, myRow, 2)
+                Next myRow
                 Me.LblMessege.Text = "1st Stage"
             Case 2          '=============================
-                For myAlfa = 1 To 6
-                    Me.myGame.Setit(Alfa(), myAlfa, 2)
-                Next myAlfa
-                For myAlfa = 7 To 9
+                For myRow = 1 To 6
+                    Me.myGame.Setit(Alfa(), myRow, 2)
+                Next myRow
+                For myRow = 7 To 9
                     Randomize()
                     ' The chance is 1.5 times the number of C helpers used, out of 5. For example,
                     ' 2 uses give 3 in 5. With 4 or more uses the spot always appears, and with 0
                     ' it never does.
                     If Rnd() * 5 < (Me.NumChemCounter.Value + Me.NumChemCounter.Value / 2) Then
-                        Me.myGame.Setit(Alfa(), myAlfa, 2)
+                        Me.myGame.Setit(Alfa(), myRow, 2)
                     End If
-                Next myAlfa
-                For myAlfa = 10 To 12
+                Next myRow
+                For myRow = 10 To 12
                     Randomize()
                     ' The chance is the number of car ticks from the last stage, out of 1000. For
                     ' example, 500 ticks give half.
                     If Rnd() * 1000 < Me.NumCarCounter.Value Then
-                        Me.myGame.Setit(Alfa(), myAlfa, 2)
+                        Me.myGame.Setit(Alfa(), myRow, 2)
                     End If
-                Next myAlfa
+                Next myRow
                 Me.LblMessege.Text = "2nd Stage"
             Case 3          'oooooooooooooooooooooooooooooooooooooooo
-                For myAlfa = 1 To 6
-                    Me.myGame.Setit(Alfa(), myAlfa, 2)
-                Next myAlfa
-                For myAlfa = 7 To 9
+                For myRow = 1 To 6
+                    Me.myGame.Setit(Alfa(), myRow, 2)
+                Next myRow
+                For myRow = 7 To 9
                     Randomize()
                     If Rnd() * 5 < (Me.NumChemCounter.Value + Me.NumChemCounter.Value / 2) Then
-                        Me.myGame.Setit(Alfa(), myAlfa, 2)
+                        Me.myGame.Setit(Alfa(), myRow, 2)
                     End If
-                Next myAlfa
-                For myAlfa = 10 To 12
+                Next myRow
+                For myRow = 10 To 12
                     Randomize()
                     If Rnd() * 1000 < Me.NumCarCounter.Value Then
-                        Me.myGame.Setit(Alfa(), myAlfa, 2)
+                        Me.myGame.Setit(Alfa(), myRow, 2)
                     End If
-                Next myAlfa
+                Next myRow
                 Me.LblMessege.Text = "3rd Stage"
         End Select
         'Color Set New Stage (End)
 
         'myGeo is used for the Display Direction of the monster. - Start
-        For myAlfa = 0 To 12
+        For myRow = 0 To 12
             'Used for Moving Direction.
-            Me.myGame.Setit(0, myAlfa, 5)
+            Me.myGame.Setit(0, myRow, 5)
             'Used for Moving Continuously.
-            Me.myGame.Setit(0, myAlfa, 6)
+            Me.myGame.Setit(0, myRow, 6)
             'Used for the left or right of The Monster.
-            Me.myGame.Setit(0, myAlfa, 7)
-        Next myAlfa
+            Me.myGame.Setit(0, myRow, 7)
+        Next myRow
         'myGeo is used for the Display Direction of the monster. -End
 
         'Saru and Dst Label are Enable.
@@ -335,11 +335,11 @@ JoinOne:
             '------Direction
             DirMon()
             '----------Moving Mon.
-            Dim myGeo As Integer
+            Dim myRow As Integer
             ' Only monsters with the alive flag move. Dead ones keep their last position.
-            For myGeo = 1 To 12
-                If CBool(Me.myGame.Getit(myGeo, 7)) Then MoveMon(myGeo)
-            Next myGeo
+            For myRow = 1 To 12
+                If CBool(Me.myGame.Getit(myRow, 7)) Then MoveMon(myRow)
+            Next myRow
             '-----------CarConsideration
             If CBool(Me.NumCarSw.Value) Then Me.NumCarCounter.Value = Me.NumCarCounter.Value + 1
             '------------Mon gets Position.
@@ -590,21 +590,21 @@ JoinOne:
     ''' never comes back.
     ''' </summary>
     Public Sub PollutionGoes()
-        Dim myAlfa As Integer
+        Dim myRow As Integer
         Dim myPolx As Integer
-        For myAlfa = 1 To 12
-            Select Case Me.myGame.Getit(myAlfa, 2)
+        For myRow = 1 To 12
+            Select Case Me.myGame.Getit(myRow, 2)
                 ' Values of 255 and above stay at 255.
                 Case Is > 254
                     myPolx = 255
                 Case Is > 0
-                    myPolx = Me.myGame.Getit(myAlfa, 2) + 1
+                    myPolx = Me.myGame.Getit(myRow, 2) + 1
                 Case Is <= 0
                     myPolx = 0
                     GeoSaru()
             End Select
-            Me.myGame.Setit(myPolx, myAlfa, 2)
-        Next myAlfa
+            Me.myGame.Setit(myPolx, myRow, 2)
+        Next myRow
     End Sub
 #End Region
 #Region "Monster_Move"
@@ -759,19 +759,19 @@ JoinOne:
     ''' turn at the next grid line.
     ''' </summary>
     Public Sub DirMon()
-        Dim myAlfa As Integer
+        Dim myRow As Integer
         Dim myGeo As Integer
-        For myAlfa = 1 To 12
+        For myRow = 1 To 12
             Randomize()
             ' Int(Rnd() * 1.02) is 1 only when Rnd is at least 1/1.02, so each monster has about a
             ' 2% chance per tick to pick a new direction.
             If Int(Rnd() * 1.02) = 0 Then GoTo JoinOne
             Randomize()
             myGeo = Int(Rnd() * 4) + 1
-            If Me.myGame.Getit(myAlfa, 5) = myGeo Then GoTo JoinOne
-            Me.myGame.Setit(myGeo, myAlfa, 5)
+            If Me.myGame.Getit(myRow, 5) = myGeo Then GoTo JoinOne
+            Me.myGame.Setit(myGeo, myRow, 5)
 JoinOne:
-        Next myAlfa
+        Next myRow
     End Sub
 
     ''' <summary>
@@ -1024,12 +1024,12 @@ JoinOne:
     ''' before this tick's moves.
     ''' </summary>
     Public Sub CheckGameOver()
-        Dim myWhi As Integer
-        For myWhi = 1 To 12
-            If Me.myGame.Getit(myWhi, 3) = Me.myGame.Getit(0, 0) And _
-               Me.myGame.Getit(myWhi, 4) = Me.myGame.Getit(0, 1) And _
-               Me.myGame.Getit(myWhi, 7) = 1 Then GameOver()
-        Next myWhi
+        Dim myRow As Integer
+        For myRow = 1 To 12
+            If Me.myGame.Getit(myRow, 3) = Me.myGame.Getit(0, 0) And _
+               Me.myGame.Getit(myRow, 4) = Me.myGame.Getit(0, 1) And _
+               Me.myGame.Getit(myRow, 7) = 1 Then GameOver()
+        Next myRow
     End Sub
 
     ''' <summary>
@@ -1051,11 +1051,11 @@ JoinOne:
     ''' Levels are never negative, so a total of 0 means every spot is clean.
     ''' </summary>
     Public Sub CheckFinish()
-        Dim myAli As Integer
+        Dim myRow As Integer
         Dim myTotal As Integer
-        For myAli = 1 To 12
-            myTotal += Me.myGame.Getit(myAli, 2)
-        Next myAli
+        For myRow = 1 To 12
+            myTotal += Me.myGame.Getit(myRow, 2)
+        Next myRow
         If myTotal = 0 Then GameFinish()
         'Game is Finished
     End Sub
@@ -1153,12 +1153,12 @@ JoinOne:
     ''' monkey is stopped.
     ''' </summary>
     Public Sub CleanSaru()
-        Dim myAlfa As Integer
+        Dim myRow As Integer
         Dim myPoly As Integer
-        For myAlfa = 1 To 12
-            If (Me.myGame.Getit(myAlfa, 0) = Me.myGame.Getit(0, 0) And _
-                Me.myGame.Getit(myAlfa, 1) = Me.myGame.Getit(0, 1)) And _
-                Me.myGame.Getit(myAlfa, 2) > 0 Then
+        For myRow = 1 To 12
+            If (Me.myGame.Getit(myRow, 0) = Me.myGame.Getit(0, 0) And _
+                Me.myGame.Getit(myRow, 1) = Me.myGame.Getit(0, 1)) And _
+                Me.myGame.Getit(myRow, 2) > 0 Then
                 ' In the car, the offer depends on the C helper flag and count. On foot, it
                 ' depends on the M ones. Both buttons are shown either way.
                 If Me.NumCarSw.Value = 1 Then
@@ -1176,7 +1176,7 @@ JoinOne:
                 ' Stopping here keeps the monkey on the spot until a direction button is pressed.
                 Me.NumDirNow.Value = 0
 
-                Select Case Me.myGame.Getit(myAlfa, 2)
+                Select Case Me.myGame.Getit(myRow, 2)
                     ' A level of 1 goes straight to 0, so the step of 2 below never goes below 0.
                     Case Is < 2
                         myPoly = 0
@@ -1188,8 +1188,8 @@ JoinOne:
                         ElseIf Me.NumChemiB.Value = 1 Then
                             ' An armed M helper takes 125 off once and then disarms. For example,
                             ' 200 goes to 75, and normal cleaning continues from there.
-                            If Me.myGame.Getit(myAlfa, 2) - 125 >= 0 Then
-                                myPoly = Me.myGame.Getit(myAlfa, 2) - 125
+                            If Me.myGame.Getit(myRow, 2) - 125 >= 0 Then
+                                myPoly = Me.myGame.Getit(myRow, 2) - 125
                                 Me.NumChemiB.Value = 0
                                 Me.NumChemi.Value = 0
                             Else
@@ -1198,13 +1198,13 @@ JoinOne:
                         Else
                             ' Without a helper, each tick removes 2. For example, a level of 200
                             ' takes 100 ticks.
-                            myPoly = Me.myGame.Getit(myAlfa, 2) - 2
+                            myPoly = Me.myGame.Getit(myRow, 2) - 2
                         End If
                 End Select
-                Me.myGame.Setit(myPoly, myAlfa, 2)
+                Me.myGame.Setit(myPoly, myRow, 2)
             End If
 
-        Next myAlfa
+        Next myRow
     End Sub
 
     ''' <summary>
