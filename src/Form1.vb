@@ -777,8 +777,8 @@ JoinOne:
     ''' <summary>
     ''' Records the direction just taken, so that MoveMon0 keeps to it between grid lines.
     ''' </summary>
-    Public Sub UpDateMonDir(ByVal Mu As Integer)
-        Me.myGame.Setit(Me.myGame.Getit(Mu, 5), Mu, 6)
+    Public Sub UpDateMonDir(ByVal M As Integer)
+        Me.myGame.Setit(Me.myGame.Getit(M, 5), M, 6)
     End Sub
 
     ''' <summary>
@@ -796,7 +796,7 @@ JoinOne:
                 End If
             Case 2
                 If Me.myGame.Getit(M, 4) / 32 = Int(Me.myGame.Getit(M, 4) / 32) Then
-                    Movemon2(M)
+                    MoveMon2(M)
                     UpDateMonDir(M)
                 Else
                     MoveMon0(M)
@@ -823,16 +823,16 @@ JoinOne:
     ''' A column 6 value of 0 (never moved yet) matches no case, so the monster waits for an aligned
     ''' turn.
     ''' </summary>
-    Public Sub MoveMon0(ByVal M0 As Integer)
-        Select Case Me.myGame.Getit(M0, 6)
+    Public Sub MoveMon0(ByVal M As Integer)
+        Select Case Me.myGame.Getit(M, 6)
             Case 1
-                MoveMon1(M0)
+                MoveMon1(M)
             Case 2
-                Movemon2(M0)
+                MoveMon2(M)
             Case 3
-                MoveMon3(M0)
+                MoveMon3(M)
             Case 4
-                MoveMon4(M0)
+                MoveMon4(M)
         End Select
     End Sub
 
@@ -840,75 +840,75 @@ JoinOne:
     ''' Monsters 1 to 9 move 1 pixel per tick and monsters 10 to 12 move 2. The 2-pixel moves stay
     ''' aligned because every start is a multiple of 32.
     ''' </summary>
-    Public Sub MoveMon1(ByVal M1 As Integer)
+    Public Sub MoveMon1(ByVal M As Integer)
         Dim myPoly As Integer
 
-        Select Case Me.myGame.Getit(M1, 4)
+        Select Case Me.myGame.Getit(M, 4)
             Case Is > 256
                 myPoly = 256
             Case Is >= 0
-                If M1 < 10 Then
-                    myPoly = Me.myGame.Getit(M1, 4) - 1
+                If M < 10 Then
+                    myPoly = Me.myGame.Getit(M, 4) - 1
                 Else
-                    myPoly = Me.myGame.Getit(M1, 4) - 2
+                    myPoly = Me.myGame.Getit(M, 4) - 2
                 End If
 
             Case Is < 0
                 myPoly = 0
         End Select
 
-        Me.myGame.Setit(myPoly, M1, 4)
+        Me.myGame.Setit(myPoly, M, 4)
     End Sub
 
-    Public Sub Movemon2(ByVal M2 As Integer)
+    Public Sub MoveMon2(ByVal M As Integer)
         Dim myPoly As Integer
 
-        Select Case Me.myGame.Getit(M2, 3)
+        Select Case Me.myGame.Getit(M, 3)
             Case Is > 256
                 myPoly = 256
             Case Is >= 0
-                If M2 < 10 Then
-                    myPoly = Me.myGame.Getit(M2, 3) + 1
+                If M < 10 Then
+                    myPoly = Me.myGame.Getit(M, 3) + 1
                 Else
-                    myPoly = Me.myGame.Getit(M2, 3) + 2
+                    myPoly = Me.myGame.Getit(M, 3) + 2
                 End If
             Case Is < 0
                 myPoly = 0
         End Select
 
-        Me.myGame.Setit(myPoly, M2, 3)
+        Me.myGame.Setit(myPoly, M, 3)
     End Sub
 
-    Public Sub MoveMon3(ByVal M3 As Integer)
+    Public Sub MoveMon3(ByVal M As Integer)
         Dim myPoly As Integer
 
-        Select Case Me.myGame.Getit(M3, 4)
+        Select Case Me.myGame.Getit(M, 4)
             Case Is > 256
                 myPoly = 256
             Case Is >= 0
-                If M3 < 10 Then
-                    myPoly = Me.myGame.Getit(M3, 4) + 1
+                If M < 10 Then
+                    myPoly = Me.myGame.Getit(M, 4) + 1
                 Else
-                    myPoly = Me.myGame.Getit(M3, 4) + 2
+                    myPoly = Me.myGame.Getit(M, 4) + 2
                 End If
             Case Is < 0
                 myPoly = 0
         End Select
 
-        Me.myGame.Setit(myPoly, M3, 4)
+        Me.myGame.Setit(myPoly, M, 4)
     End Sub
 
-    Public Sub MoveMon4(ByVal M4 As Integer)
+    Public Sub MoveMon4(ByVal M As Integer)
         Dim myPoly As Integer
 
-        Select Case Me.myGame.Getit(M4, 3)
+        Select Case Me.myGame.Getit(M, 3)
             Case Is > 256
                 myPoly = 256
             Case Is >= 0
-                If M4 < 10 Then
-                    myPoly = Me.myGame.Getit(M4, 3) - 1
+                If M < 10 Then
+                    myPoly = Me.myGame.Getit(M, 3) - 1
                 Else
-                    myPoly = Me.myGame.Getit(M4, 3) - 2
+                    myPoly = Me.myGame.Getit(M, 3) - 2
                 End If
 
 
@@ -916,7 +916,7 @@ JoinOne:
                 myPoly = 0
         End Select
 
-        Me.myGame.Setit(myPoly, M4, 3)
+        Me.myGame.Setit(myPoly, M, 3)
     End Sub
 #End Region
 
