@@ -232,10 +232,10 @@ Public Class Form1
     ''' growth step.
     ''' </summary>
     Public Function Alfa()
-        Dim myGeo As Integer
+        Dim myAlfa As Integer
         Randomize()
-        myGeo = Int(Rnd() * 255)
-        Return myGeo
+        myAlfa = Int(Rnd() * 255)
+        Return myAlfa
     End Function
 
     ''' <summary>
@@ -760,16 +760,16 @@ JoinOne:
     ''' </summary>
     Public Sub DirMon()
         Dim myRow As Integer
-        Dim myGeo As Integer
+        Dim myDir As Integer
         For myRow = 1 To 12
             Randomize()
             ' Int(Rnd() * 1.02) is 1 only when Rnd is at least 1/1.02, so each monster has about a
             ' 2% chance per tick to pick a new direction.
             If Int(Rnd() * 1.02) = 0 Then GoTo JoinOne
             Randomize()
-            myGeo = Int(Rnd() * 4) + 1
-            If Me.myGame.Getit(myRow, 5) = myGeo Then GoTo JoinOne
-            Me.myGame.Setit(myGeo, myRow, 5)
+            myDir = Int(Rnd() * 4) + 1
+            If Me.myGame.Getit(myRow, 5) = myDir Then GoTo JoinOne
+            Me.myGame.Setit(myDir, myRow, 5)
 JoinOne:
         Next myRow
     End Sub
@@ -1301,11 +1301,11 @@ JoinOne:
     ''' The button darkens by 1 for every 8 car ticks. For example, 400 ticks give a grey of 205.
     ''' </summary>
     Public Sub DrawCar()
-        Dim myIzm As Integer = 255 - Int(Me.NumCarCounter.Value / 8)
-        If myIzm < 0 Then
+        Dim myGrey As Integer = 255 - Int(Me.NumCarCounter.Value / 8)
+        If myGrey < 0 Then
             Me.BtnCar.BackColor = System.Drawing.Color.FromArgb(255, 0, 0, 0)
         Else
-            Me.BtnCar.BackColor = System.Drawing.Color.FromArgb(255, myIzm, myIzm, myIzm)
+            Me.BtnCar.BackColor = System.Drawing.Color.FromArgb(255, myGrey, myGrey, myGrey)
         End If
     End Sub
 #End Region
