@@ -78,7 +78,7 @@ Public Class Form1
 
         'Clock is Initialized.
         Randomize()
-        ' < X < 1
+        ' 0 < X < 1
         Me.NumClockAlfa.Value = Int(Rnd() * 800 + 200) / 1000
         ' The NumClockAlfa value set above is between 0.200 and 0.999 and seeds ClockFin. The
         ' clock returns to opaque white until the next game ends.
@@ -155,16 +155,16 @@ Public Class Form1
         End Select
         'Color Set New Stage (End)
 
-        'myGeo is used for the Display Direction of the monster. - Start
+        'Directions and alive flags of the monsters. - Start
         For myRow = 0 To 12
             'Used for Moving Direction.
             Me.myGame.Setit(0, myRow, 5)
             'Used for Moving Continuously.
             Me.myGame.Setit(0, myRow, 6)
-            'Used for the left or right of The Monster.
+            'Used for the Alive flag of The Monster.
             Me.myGame.Setit(0, myRow, 7)
         Next myRow
-        'myGeo is used for the Display Direction of the monster. -End
+        'Directions and alive flags of the monsters. -End
 
         'Saru and Dst Label are Enable.
         Me.LblOsaru.Visible = True
